@@ -1,0 +1,22 @@
+Imports BarcodeLib
+Public Class FrmGSB
+
+    Private ConnectionString As DataBase
+    Private dv As DataView
+    Private ds As DataTable
+    Private dv1 As DataView
+
+    Private Sub MenuItem4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnQuit.Click
+        Close()
+    End Sub
+
+
+    ''' <summary>
+    ''' Fires once per painted row, after the row's own drawing, so dgvNo's output stays visible.
+    ''' </summary>
+    Private Sub dgvInfo_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles dgvInfo.RowPostPaint
+        Call dgvNo(dgvInfo, e)
+
+    End Sub
+
+End Class

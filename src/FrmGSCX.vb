@@ -1,0 +1,27 @@
+Public Class FrmGSCX
+    Private ConnectionString As DataBase
+    Private dv As DataView
+    Private ds As DataTable
+    Private SqlStr As String
+    Dim js1 As String
+
+    ''' <summary>
+    ''' Bound to btnQuit through Handles, not through any menu item.
+    ''' </summary>
+    Private Sub MenuItem4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnQuit.Click
+        Close()
+    End Sub
+
+
+    ''' <summary>
+    ''' Runs after each visible row paints; scrolling repaints rows and calls dgvNo again.
+    ''' </summary>
+    Private Sub dgvInfo_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles dgvInfo.RowPostPaint
+        Call dgvNo(dgvInfo, e)
+
+    End Sub
+
+    Private Sub dgvCP_Leave(sender As Object, e As EventArgs)
+        dgvCP.Visible = False
+    End Sub
+End Class

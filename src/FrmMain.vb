@@ -1,0 +1,113 @@
+Imports System.Management
+Imports ZalbeRa
+Imports SimpleUpdater
+
+Partial Public Class FrmMain
+    Private DB As DataBase
+    Private view As DataView
+    Dim notiWin As DeviceNotify
+    Dim OnBehalfUser As String     '委托的职员
+    Dim OnBehalfUserName As String '委托的名称
+
+    ''' <summary>
+    ''' Runs once per program run, before the first FrmMain is created or any of its shared members
+    ''' is used.
+    ''' </summary>
+    Shared Sub New()
+        ZalbeRa.Startup()
+    End Sub
+
+    ''' <summary>
+    ''' The menu item and toolbar button share this handler. Close raises FormClosing, so the exit
+    ''' can still be cancelled there.
+    ''' </summary>
+    Private Sub tsmExit_Click(sender As Object, e As EventArgs) Handles tsmExit.Click, tsbExit.Click
+        Me.Close()
+    End Sub
+
+    Private Sub tsmRemote_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmRemote.Click, tsbRemote.Click
+        ' Sender and event args are passed as Nothing, so RemoteAssistance must not read them.
+        RemoteAssistance(Nothing, Nothing)
+    End Sub
+
+    Private Sub tsmCPSZ1_Click(ByVal sender As Object, ByVal e As EventArgs)
+        tsmCPSZ_Click(Nothing, Nothing)
+    End Sub
+
+    Private Sub tsmRYSZ1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmRYSZ.Click, tsbRYSZ.Click
+        tsmRYSZ_Click(Nothing, Nothing)
+    End Sub
+
+    Private Sub tsmYHGL1_Click(ByVal sender As Object, ByVal e As EventArgs)
+        tsmYHGL_Click(Nothing, Nothing)
+    End Sub
+
+    Private Sub tsmJJGZ1_Click(ByVal sender As Object, ByVal e As EventArgs)
+        tsmJJGZ_Click(Nothing, Nothing)
+    End Sub
+
+    Private Sub tsmBZ1_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim frm As New FrmReg()
+        frm.ShowDialog()
+    End Sub
+
+    Private Sub tsmAbout1_Click_(ByVal sender As Object, ByVal e As EventArgs) Handles tsmAbout.Click
+        Dim frm As New AboutBox1()
+        frm.ShowDialog()
+    End Sub
+
+    Private Sub tsmExit1_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Shown modally, so the main window is blocked until the backup window closes.
+    ''' </summary>
+    Private Sub tsmSJBF1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmSJBF.Click
+        Dim frm As New FrmBakUp()
+        frm.ShowDialog()
+    End Sub
+
+    Private Sub tsmXGMM1_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim frm As New FrmXGMM()
+        frm.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' The menu item and the toolbar entry button both open the same entry window through
+    ''' tsmLRJL_Click.
+    ''' </summary>
+    Private Sub tsmJJKJ1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmJJKJ.Click, tsbJJLR.Click
+        tsmLRJL_Click(Nothing, Nothing)
+    End Sub
+
+    Private Sub tsmXMCX1_Click(ByVal sender As Object, ByVal e As EventArgs)
+        tsmXMCX_Click(Nothing, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' LayoutMdi moves only MDI child windows. With none open, nothing changes.
+    ''' </summary>
+    Private Sub tsmCD_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmCD.Click
+        Me.LayoutMdi(MdiLayout.Cascade)
+    End Sub
+
+    Private Sub TsmTileH_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmSPPP.Click
+        Me.LayoutMdi(MdiLayout.TileHorizontal)
+    End Sub
+
+    Private Sub TsmTileV_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmCZPP.Click
+        Me.LayoutMdi(MdiLayout.TileVertical)
+    End Sub
+
+    ''' <summary>
+    ''' ArrangeIcons lines up only minimized child windows.
+    ''' </summary>
+    Private Sub Tsm_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmPLTB.Click
+        Me.LayoutMdi(MdiLayout.ArrangeIcons)
+    End Sub
+
+    Private Sub tsmCPGX1_Click(ByVal sender As Object, ByVal e As EventArgs)
+        tsmCPGX_Click(Nothing, Nothing)
+    End Sub
+End Class
