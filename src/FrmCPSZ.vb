@@ -24,6 +24,49 @@ Partial Public Class FrmCPSZ
 
 #Region "操作按钮"
 
+    Private Sub FrmCPSZ_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        db = New DataBase()
+        LoadData()
+    End Sub
+
+    ''' <summary>
+    ''' 读出产品列表。
+    ''' </summary>
+    Private Sub LoadData()
+        dvGrid = db.GetTable("SELECT * FROM 产品 ORDER BY 编码").DefaultView
+        Me.dgvInfo.DataSource = dvGrid
+    End Sub
+
+    ''' <summary>
+    ''' 把当前行放进编辑框；没有当前行时不做什么。
+    ''' </summary>
+    Private Sub tsbEdit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsbEdit.Click
+        If Me.dgvInfo.CurrentRow Is Nothing Then Return
+        Dim dr As DataRowView = Me.dgvInfo.CurrentRow.DataBoundItem
+        Me.txtBM.Text = dr("编码").ToString
+        Me.txtMC.Text = dr("名称").ToString
+        Me.txtPY.Text = dr("拼音").ToString
+        Me.txtZL.Text = dr("重量").ToString
+        Me.cboCPLB.Text = dr("类别").ToString
+        Me.txtHH.Text = dr("货号").ToString
+        Me.txtBarCode.Text = dr("条码").ToString
+        Me.txtSL.Text = dr("数量").ToString
+        Me.txtZP.Text = dr("照片").ToString
+        Me.txtBZ.Text = dr("备注").ToString
+        Me.cboStop.Text = dr("停用").ToString
+        isAdd = False
+    End Sub
+
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        If Me.txtMC.Text.Trim = "" Then
+            MsgBox("名称不能为空！", MsgBoxStyle.Exclamation)
+            Return
+        End If
+        db.ExecuteSql("UPDATE 产品 SET 名称 = @p1, 拼音 = @p2, 重量 = @p3, 类别 = @p4, 货号 = @p5, 条码 = @p6, 数量 = @p7, 照片 = @p8, 备注 = @p9, 停用 = @p10 WHERE 编码 = @p0",
+                      Me.txtBM.Text, Me.txtMC.Text.Trim, Me.txtPY.Text, Me.txtZL.Text, Me.cboCPLB.Text, Me.txtHH.Text, Me.txtBarCode.Text, Me.txtSL.Text, Me.txtZP.Text, Me.txtBZ.Text, Me.cboStop.Text)
+        LoadData()
+    End Sub
+
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Close()
     End Sub

@@ -18,7 +18,7 @@ Public Class FrmGRMX
     End Sub
 
 
-    Private Sub txtRY_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtRY_TextChanged(sender As Object, e As EventArgs) Handles txtRY.TextChanged
         dgvRY.Visible = False
     End Sub
 

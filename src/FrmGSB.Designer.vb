@@ -30,4 +30,28 @@ Partial Class FrmGSB
     Friend WithEvents dtpBegin As System.Windows.Forms.DateTimePicker
     Friend WithEvents lblTime As System.Windows.Forms.Label
     Friend WithEvents dgvInfo As System.Windows.Forms.DataGridView
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.lblTime = New Label With {.Text = "开始日期", .Location = New Point(10, 22), .AutoSize = True}
+        Me.dtpBegin = New DateTimePicker With {.Location = New Point(70, 18), .Size = New Size(120, 21)}
+        Me.Label2 = New Label With {.Text = "结束日期", .Location = New Point(200, 22), .AutoSize = True}
+        Me.dtpEnd = New DateTimePicker With {.Location = New Point(260, 18), .Size = New Size(120, 21)}
+        Me.chkCJ = New CheckBox With {.Text = "车间", .Location = New Point(395, 20), .AutoSize = True}
+        Me.Label3 = New Label With {.Text = "车间", .Location = New Point(455, 22), .AutoSize = True}
+        Me.cboCJ = New ComboBox With {.Location = New Point(490, 18), .Size = New Size(120, 21)}
+        Me.btnBM = New Button With {.Text = "部门", .Location = New Point(10, 50)}
+        Me.btnFind = New Button With {.Text = "查询", .Location = New Point(95, 50)}
+        Me.btnCopy = New Button With {.Text = "复制", .Location = New Point(180, 50)}
+        Me.btnPrint = New Button With {.Text = "打印", .Location = New Point(265, 50)}
+        Me.btnQuit = New Button With {.Text = "退出", .Location = New Point(350, 50)}
+        Me.GroupBox1 = New GroupBox With {.Dock = DockStyle.Fill}
+        Me.GroupBox1.Controls.AddRange(New Control() {Me.lblTime, Me.dtpBegin, Me.Label2, Me.dtpEnd, Me.chkCJ, Me.Label3, Me.cboCJ, Me.btnBM, Me.btnFind, Me.btnCopy, Me.btnPrint, Me.btnQuit})
+        Me.Panel1 = New Panel With {.Dock = DockStyle.Top, .Height = 85}
+        Me.Panel1.Controls.Add(Me.GroupBox1)
+        Me.dgvInfo = New DataGridView With {.Dock = DockStyle.Fill}
+        Me.Controls.AddRange(New Control() {Me.dgvInfo, Me.Panel1})
+        Me.ClientSize = New Size(800, 500)
+        Me.Text = "工时表"
+    End Sub
 End Class

@@ -21,7 +21,7 @@ Public Class FrmGSCX
 
     End Sub
 
-    Private Sub dgvCP_Leave(sender As Object, e As EventArgs)
+    Private Sub dgvCP_Leave(sender As Object, e As EventArgs) Handles dgvCP.Leave
         dgvCP.Visible = False
     End Sub
 End Class

@@ -18,6 +18,13 @@ Partial Public Class FrmMain
     End Sub
 
     ''' <summary>
+    ''' 打开数据库，第一次运行时建库。
+    ''' </summary>
+    Private Sub FrmMain_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+        DB = New DataBase()
+    End Sub
+
+    ''' <summary>
     ''' The menu item and toolbar button share this handler. Close raises FormClosing, so the exit
     ''' can still be cancelled there.
     ''' </summary>
@@ -30,7 +37,7 @@ Partial Public Class FrmMain
         RemoteAssistance(Nothing, Nothing)
     End Sub
 
-    Private Sub tsmCPSZ1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub tsmCPSZ1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmCPSZ.Click, tsbCPSZ.Click
         tsmCPSZ_Click(Nothing, Nothing)
     End Sub
 
@@ -38,15 +45,15 @@ Partial Public Class FrmMain
         tsmRYSZ_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub tsmYHGL1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub tsmYHGL1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmYHGL.Click
         tsmYHGL_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub tsmJJGZ1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub tsmJJGZ1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmJJGZ.Click
         tsmJJGZ_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub tsmBZ1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub tsmBZ1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmRJZC.Click
         Dim frm As New FrmReg()
         frm.ShowDialog()
     End Sub
@@ -68,7 +75,7 @@ Partial Public Class FrmMain
         frm.ShowDialog()
     End Sub
 
-    Private Sub tsmXGMM1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub tsmXGMM1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmXGMM.Click
         Dim frm As New FrmXGMM()
         frm.ShowDialog()
     End Sub
@@ -81,7 +88,7 @@ Partial Public Class FrmMain
         tsmLRJL_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub tsmXMCX1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub tsmXMCX1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmXMCX.Click
         tsmXMCX_Click(Nothing, Nothing)
     End Sub
 
@@ -107,7 +114,76 @@ Partial Public Class FrmMain
         Me.LayoutMdi(MdiLayout.ArrangeIcons)
     End Sub
 
-    Private Sub tsmCPGX1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub tsmCPGX1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmCPGX.Click, tsbCPGX.Click
         tsmCPGX_Click(Nothing, Nothing)
+    End Sub
+
+#Region "打开窗口"
+    ''' <summary>
+    ''' 以主窗口的子窗口打开。
+    ''' </summary>
+    Private Sub ShowChild(ByVal frm As Form)
+        frm.MdiParent = Me
+        frm.Show()
+    End Sub
+
+    Private Sub tsmCPSZ_Click(ByVal sender As Object, ByVal e As EventArgs)
+        ShowChild(New FrmCPSZ())
+    End Sub
+
+    Private Sub tsmRYSZ_Click(ByVal sender As Object, ByVal e As EventArgs)
+        ShowChild(New FrmRYSZ())
+    End Sub
+
+    Private Sub tsmYHGL_Click(ByVal sender As Object, ByVal e As EventArgs)
+        ShowChild(New FrmUser())
+    End Sub
+
+    Private Sub tsmJJGZ_Click(ByVal sender As Object, ByVal e As EventArgs)
+        ShowChild(New FrmGRMX())
+    End Sub
+
+    Private Sub tsmXMCX_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmSMCX.Click
+        ShowChild(New FrmSMCX())
+    End Sub
+
+    Private Sub tsmCPGX_Click(ByVal sender As Object, ByVal e As EventArgs)
+        ShowChild(New FrmCPGX())
+    End Sub
+
+    Private Sub tsmLRJL_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmLRJL.Click, tsmSMJJ.Click
+        ShowChild(New FrmSMJJ())
+    End Sub
+
+    Private Sub tsmCPCX_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmCPCX.Click
+        ShowChild(New FrmCPCX())
+    End Sub
+
+    Private Sub tsmJGMX_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmJGMX.Click, tsbJGMX.Click
+        ShowChild(New FrmJGMX())
+    End Sub
+
+    Private Sub tsmSJZD_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmSJZD.Click
+        ShowChild(New FrmSJZD())
+    End Sub
+
+    Private Sub tsmGSCX_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmGSCX.Click
+        ShowChild(New FrmGSCX())
+    End Sub
+
+    Private Sub tsmGSB_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmGSB.Click
+        ShowChild(New FrmGSB())
+    End Sub
+
+    Private Sub tsmOption_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmOption.Click
+        ShowChild(New FrmOption())
+    End Sub
+#End Region
+
+    ''' <summary>
+    ''' 启动 Windows 远程协助，由用户邀请他人帮助。
+    ''' </summary>
+    Private Sub RemoteAssistance(ByVal sender As Object, ByVal e As EventArgs)
+        Process.Start("msra.exe", "/novice")
     End Sub
 End Class

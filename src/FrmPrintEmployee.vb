@@ -10,10 +10,9 @@ Partial Public Class FrmPrintEmployee
     End Sub
 
     ''' <summary>
-    ''' Without a Handles clause, this runs only once attached; dgvNo then gets each painted row's
-    ''' arguments.
+    ''' dgvNo gets each painted row's arguments.
     ''' </summary>
-    Private Sub dgvInfo_RowPostPaint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs)
+    Private Sub dgvInfo_RowPostPaint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles dgvInfo.RowPostPaint
         dgvNo(Me.dgvInfo, e)
     End Sub
 End Class

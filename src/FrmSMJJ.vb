@@ -25,11 +25,11 @@ Public Class FrmSMJJ
         dgvNo(dgvInfo, e)
     End Sub
 
-    Private Sub txtDJH_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtDJH_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDJH.Enter
         cboRY_C.Visible = False
     End Sub
 
-    Private Sub txtSL_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSL_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSL.Enter
         cboRY_C.Visible = False
     End Sub
 End Class

@@ -32,4 +32,31 @@ Partial Class FrmUser
     Friend WithEvents lblYHBM As System.Windows.Forms.Label
     Friend WithEvents btnReturn As System.Windows.Forms.Button
     Friend WithEvents btnYSJC As System.Windows.Forms.Button
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Panel1 = New Panel With {.Dock = DockStyle.Top, .Height = 40}
+        Me.lblTitle = New Label With {.Text = "用户管理", .Location = New Point(12, 12), .AutoSize = True}
+        Me.dgvInfo = New DataGridView With {.Dock = DockStyle.Fill}
+        Me.GroupBox1 = New GroupBox With {.Dock = DockStyle.Right, .Width = 260}
+        Me.lblYHBM = New Label With {.Text = "用户编码", .Location = New Point(12, 28), .AutoSize = True}
+        Me.txtID = New TextBox With {.Location = New Point(85, 25), .Size = New Size(160, 21)}
+        Me.lblName = New Label With {.Text = "姓名", .Location = New Point(12, 58), .AutoSize = True}
+        Me.txtName = New TextBox With {.Location = New Point(85, 55), .Size = New Size(160, 21)}
+        Me.lblPass = New Label With {.Text = "密码", .Location = New Point(12, 88), .AutoSize = True}
+        Me.txtPass = New TextBox With {.Location = New Point(85, 85), .Size = New Size(160, 21), .UseSystemPasswordChar = True}
+        Me.lblEnter = New Label With {.Text = "确认密码", .Location = New Point(12, 118), .AutoSize = True}
+        Me.txtEnter = New TextBox With {.Location = New Point(85, 115), .Size = New Size(160, 21), .UseSystemPasswordChar = True}
+        Me.btnNew = New Button With {.Text = "新增", .Location = New Point(30, 155)}
+        Me.btnEdit = New Button With {.Text = "修改", .Location = New Point(140, 155)}
+        Me.btnDel = New Button With {.Text = "删除", .Location = New Point(30, 190)}
+        Me.btnReturn = New Button With {.Text = "返回", .Location = New Point(140, 190)}
+        Me.btnYSJC = New Button With {.Text = "颜色检查", .Location = New Point(30, 225)}
+        Me.btnQuit = New Button With {.Text = "退出", .Location = New Point(140, 225)}
+        Me.Panel1.Controls.Add(Me.lblTitle)
+        Me.GroupBox1.Controls.AddRange(New Control() {Me.lblYHBM, Me.txtID, Me.lblName, Me.txtName, Me.lblPass, Me.txtPass, Me.lblEnter, Me.txtEnter, Me.btnNew, Me.btnEdit, Me.btnDel, Me.btnReturn, Me.btnYSJC, Me.btnQuit})
+        Me.Controls.AddRange(New Control() {Me.dgvInfo, Me.GroupBox1, Me.Panel1})
+        Me.ClientSize = New Size(700, 400)
+        Me.Text = "用户管理"
+    End Sub
 End Class
