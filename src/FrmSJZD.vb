@@ -53,7 +53,7 @@ Public Class FrmSJZD
     End Sub
     Private Function SelectedLB() As String
         If Me.dgvLB.CurrentRow Is Nothing Then Return ""
-        Return Me.dgvLB.CurrentRow.Cells(0).Value.ToString
+        Return Convert.ToString(Me.dgvLB.CurrentRow.Cells(0).Value)   '新行的值为空
     End Function
     Private Sub dgvLB_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvLB.SelectionChanged
         If Dv1 IsNot Nothing Then Dv1.RowFilter = If(SelectedLB() = "", "", "类别 = '" & SelectedLB().Replace("'", "''") & "'")
