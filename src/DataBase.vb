@@ -63,10 +63,7 @@ Public Class DataBase
                 Case DataRowState.Deleted
                     ExecuteSql("DELETE FROM " & table & " WHERE " & key & " = @p0", row(key, DataRowVersion.Original))
                 Case DataRowState.Modified
-                    Dim sets As New List(Of String)
-                    For Each col As DataColumn In changes.Columns
-                        sets.Add(col.ColumnName & " = @p" & col.Ordinal)
-                    Next
+                    Dim sets = changes.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName & " = @p" & c.Ordinal)
                     ExecuteSql("UPDATE " & table & " SET " & String.Join(", ", sets) & " WHERE " & key & " = @p" & changes.Columns.Count,
                                row.ItemArray.Concat({row(key, DataRowVersion.Original)}).ToArray())
                 Case DataRowState.Added
