@@ -56,11 +56,13 @@ Partial Public Class FrmMain
     Private Sub tsmBZ1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmRJZC.Click
         Dim frm As New FrmReg()
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub tsmAbout1_Click_(ByVal sender As Object, ByVal e As EventArgs) Handles tsmAbout.Click
         Dim frm As New AboutBox1()
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub tsmExit1_Click(ByVal sender As Object, ByVal e As EventArgs)
@@ -73,11 +75,13 @@ Partial Public Class FrmMain
     Private Sub tsmSJBF1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmSJBF.Click
         Dim frm As New FrmBakUp()
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub tsmXGMM1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmXGMM.Click
         Dim frm As New FrmXGMM()
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     ''' <summary>

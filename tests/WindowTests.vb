@@ -44,10 +44,10 @@ Public Class WindowTests
             Dim shown As Form = Nothing
             Modal(Sub() Member(main, entry.Item1).PerformClick(), Sub(f)
                                                                       shown = f
+                                                                      AssertLaidOut(f)
                                                                       f.Close()
                                                                   End Sub)
             Assert.IsType(entry.Item2, shown)
-            AssertLaidOut(shown)
         Next
         AssertLaidOut(New FrmPrintEmployee())
         AssertLaidOut(New FrmPrintGXMX())
