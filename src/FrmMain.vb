@@ -53,13 +53,13 @@ Partial Public Class FrmMain
         tsmJJGZ_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub tsmBZ1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmRJZC.Click
+    Private Sub tsmRJZC1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmRJZC.Click
         Dim frm As New FrmReg()
         frm.ShowDialog()
         frm.Dispose()
     End Sub
 
-    Private Sub tsmAbout1_Click_(ByVal sender As Object, ByVal e As EventArgs) Handles tsmAbout.Click
+    Private Sub tsmAbout1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmAbout.Click
         Dim frm As New AboutBox1()
         frm.ShowDialog()
         frm.Dispose()
@@ -114,7 +114,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' ArrangeIcons lines up only minimized child windows.
     ''' </summary>
-    Private Sub Tsm_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmPLTB.Click
+    Private Sub TsmArrangeIcons_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsmPLTB.Click
         Me.LayoutMdi(MdiLayout.ArrangeIcons)
     End Sub
 
