@@ -10,10 +10,7 @@ Public Class FrmGRMX
     Private ds As DataTable
     Private SqlStr As String
 
-    ''' <summary>
-    ''' Handles btnQuit despite the menu-style name; renaming must keep the Handles clause.
-    ''' </summary>
-    Private Sub MenuItem4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnQuit.Click
+    Private Sub btnQuit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnQuit.Click
         Close()
     End Sub
 

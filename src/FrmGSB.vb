@@ -6,7 +6,7 @@ Public Class FrmGSB
     Private ds As DataTable
     Private dv1 As DataView
 
-    Private Sub MenuItem4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnQuit.Click
+    Private Sub btnQuit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnQuit.Click
         Close()
     End Sub
 

@@ -5,10 +5,7 @@ Public Class FrmGSCX
     Private SqlStr As String
     Dim js1 As String
 
-    ''' <summary>
-    ''' Bound to btnQuit through Handles, not through any menu item.
-    ''' </summary>
-    Private Sub MenuItem4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnQuit.Click
+    Private Sub btnQuit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnQuit.Click
         Close()
     End Sub
 

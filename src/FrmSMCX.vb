@@ -5,7 +5,7 @@ Public Class FrmSMCX
     Dim DT As DataTable
     Dim Tsql As String
 
-    Private Sub Tool_Close(ByVal Sender As Object, ByVal e As System.EventArgs) Handles btnQuit.Click
+    Private Sub btnQuit_Click(ByVal Sender As Object, ByVal e As System.EventArgs) Handles btnQuit.Click
         Me.Close()
     End Sub
     ''' <summary>
@@ -22,7 +22,7 @@ Public Class FrmSMCX
     ''' CheckedChanged also fires when rdbRY is unchecked, so switching mode either way reruns the
     ''' search.
     ''' </summary>
-    Private Sub rdbTH_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdbRY.CheckedChanged
+    Private Sub rdbRY_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdbRY.CheckedChanged
         FindInfo()
     End Sub
 
