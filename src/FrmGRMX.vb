@@ -5,9 +5,9 @@ Public Class FrmGRMX
 
     '工资单查询界面
 
-    Private ConnectionString As DataBase
+    Private db As DataBase
     Private dv As DataView
-    Private ds As DataTable
+    Private dt As DataTable
     Private SqlStr As String
 
     Private Sub btnQuit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnQuit.Click

@@ -1,9 +1,9 @@
 Imports BarcodeLib
 Public Class FrmGSB
 
-    Private ConnectionString As DataBase
+    Private db As DataBase
     Private dv As DataView
-    Private ds As DataTable
+    Private dt As DataTable
     Private dv1 As DataView
 
     Private Sub btnQuit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnQuit.Click

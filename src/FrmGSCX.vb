@@ -1,7 +1,7 @@
 Public Class FrmGSCX
-    Private ConnectionString As DataBase
+    Private db As DataBase
     Private dv As DataView
-    Private ds As DataTable
+    Private dt As DataTable
     Private SqlStr As String
     Dim js1 As String
 

@@ -1,6 +1,6 @@
 Imports System.Windows
 Public Class FrmSJZD
-    Dim s As DataBase
+    Dim db As DataBase
     Dim Dv, Dv1 As DataView
     Dim DT As DataTable
 
@@ -35,7 +35,7 @@ Public Class FrmSJZD
 
 #Region "数据"
     Private Sub FrmSJZD_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        s = New DataBase()
+        db = New DataBase()
         Me.dgvInfo.AllowUserToAddRows = False   '条目由"添加"加入
         LoadData()
     End Sub
@@ -43,8 +43,8 @@ Public Class FrmSJZD
     ''' 左边列出类别，右边列出所选类别的条目。
     ''' </summary>
     Private Sub LoadData()
-        Dv = s.GetTable("SELECT DISTINCT 类别 FROM 数据字典 ORDER BY 类别").DefaultView
-        DT = s.GetTable("SELECT 编号, 类别, 名称 FROM 数据字典 ORDER BY 编号")
+        Dv = db.GetTable("SELECT DISTINCT 类别 FROM 数据字典 ORDER BY 类别").DefaultView
+        DT = db.GetTable("SELECT 编号, 类别, 名称 FROM 数据字典 ORDER BY 编号")
         Dv1 = New DataView(DT)
         Me.dgvLB.DataSource = Dv
         Me.dgvInfo.DataSource = Dv1
@@ -71,7 +71,7 @@ Public Class FrmSJZD
             MsgBox("名称不能为空！", MsgBoxStyle.Exclamation)
             Return
         End If
-        s.SaveTable(DT, "数据字典", "编号")
+        db.SaveTable(DT, "数据字典", "编号")
         LoadData()
     End Sub
 #End Region

@@ -1,6 +1,6 @@
 Imports System.Windows
 Public Class FrmSMCX
-    Dim S As DataBase
+    Dim db As DataBase
     Dim dv As DataView
     Dim DT As DataTable
     Dim Tsql As String
@@ -27,7 +27,7 @@ Public Class FrmSMCX
     End Sub
 
     Private Sub FrmSMCX_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        S = New DataBase()
+        db = New DataBase()
     End Sub
 
     ''' <summary>
@@ -41,7 +41,7 @@ Public Class FrmSMCX
             Tsql = "SELECT j.人员编码 AS 编码, r.姓名, SUM(j.数量) AS 数量 FROM 计件记录 j LEFT JOIN 人员 r ON r.编码 = j.人员编码 " &
                    "WHERE j.日期 BETWEEN @p0 AND @p1 GROUP BY j.人员编码, r.姓名 ORDER BY j.人员编码"
         End If
-        DT = S.GetTable(Tsql, Me.dtpBegin.Value.ToString("yyyy-MM-dd"), Me.dtpEnd.Value.ToString("yyyy-MM-dd"), Me.txtDH.Text.Trim)
+        DT = db.GetTable(Tsql, Me.dtpBegin.Value.ToString("yyyy-MM-dd"), Me.dtpEnd.Value.ToString("yyyy-MM-dd"), Me.txtDH.Text.Trim)
         dv = DT.DefaultView
         Me.dgvInfo.DataSource = dv
     End Sub
