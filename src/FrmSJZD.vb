@@ -24,10 +24,10 @@ Public Class FrmSJZD
     ''' <summary>
     ''' The combo stays visible only while it holds focus.
     ''' </summary>
-    Private Sub Contral_Lost(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboGZB.Leave
+    Private Sub cboGZB_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboGZB.Leave
         Me.cboGZB.Visible = False
     End Sub
-    Private Sub Contral_lost1(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboRYLB.Leave
+    Private Sub cboRYLB_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboRYLB.Leave
         Me.cboRYLB.Visible = False
     End Sub
  
